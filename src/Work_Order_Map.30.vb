@@ -462,14 +462,15 @@ Partial Public Class Work_Order_Map
     End Sub
 
     ''' <summary>
-    ''' Checks whether the current order's progress has reached its target. Orders 1 to 4 have
-    ''' targets of 9, 17, 33 and 71. When a target is reached, the order number goes up by one,
-    ''' progress returns to 1, a new Work_Order_Code_Form is created with the shared storage, and
-    ''' this form closes. Global_Storage must be assigned before the call.
+    ''' Checks whether the current order's progress has reached its target. Orders 1 to 5 have
+    ''' targets of 9, 17, 34, 72 and 29, one more than their plots. When a target is reached, the
+    ''' order number goes up by one, progress returns to 1, a new Work_Order_Code_Form is created
+    ''' with the shared storage, and this form closes. Global_Storage must be assigned before the
+    ''' call.
     ''' </summary>
     Public Sub WorkOrderCompletedCheck()
         ' The tests use equality, so progress that is past the target matches nothing. Order
-        ' numbers of 5 or more also match no branch, and the call then changes nothing. And
+        ' number 6 also matches no branch, and the call then changes nothing. And
         ' evaluates both operands, but both are plain property reads.
         If Global_Storage.WorkOrderNumber = 1 And Global_Storage.BlockConstructionProgress = 9 Then
             Global_Storage.WorkOrderNumber += 1
@@ -491,14 +492,21 @@ Partial Public Class Work_Order_Map
             frmWork_Order_Code_Form = New Work_Order_Code_Form(Global_Storage)
 
             Me.Close()
-        ElseIf Global_Storage.WorkOrderNumber = 3 And Global_Storage.BlockConstructionProgress = 33 Then
+        ElseIf Global_Storage.WorkOrderNumber = 3 And Global_Storage.BlockConstructionProgress = 34 Then
             Global_Storage.WorkOrderNumber += 1
             Global_Storage.BlockConstructionProgress = 1
 
             frmWork_Order_Code_Form = New Work_Order_Code_Form(Global_Storage)
 
             Me.Close()
-        ElseIf Global_Storage.WorkOrderNumber = 4 And Global_Storage.BlockConstructionProgress = 71 Then
+        ElseIf Global_Storage.WorkOrderNumber = 4 And Global_Storage.BlockConstructionProgress = 72 Then
+            Global_Storage.WorkOrderNumber += 1
+            Global_Storage.BlockConstructionProgress = 1
+
+            frmWork_Order_Code_Form = New Work_Order_Code_Form(Global_Storage)
+
+            Me.Close()
+        ElseIf Global_Storage.WorkOrderNumber = 5 And Global_Storage.BlockConstructionProgress = 29 Then
             Global_Storage.WorkOrderNumber += 1
             Global_Storage.BlockConstructionProgress = 1
 

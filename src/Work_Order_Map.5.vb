@@ -465,21 +465,14 @@ Partial Public Class Work_Order_Map
     End Sub
 
     ''' <summary>
-    ''' Plot 40 reads a different counter in each of three work orders: Block2 in order 3 (backhoe,
-    ''' landscaping), Block10 in order 4 (backhoe, dump truck, level) and Block8 in order 6
-    ''' (backhoe, landscaping). Block8 is also plot 38's counter in order 4. Only one work order
-    ''' value is current at a time, so the two readings never apply together.
+    ''' Plot 40 reads a different counter in each of two work orders: Block10 in order 4 (backhoe,
+    ''' dump truck, level) and Block8 in order 6 (backhoe, landscaping). Block8 is also plot 38's
+    ''' counter in order 4. Only one work order value is current at a time, so the two readings
+    ''' never apply together.
     ''' </summary>
     Private Sub pb_Block_40_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_40.MouseEnter
 
-        If Global_Storage.WorkOrderNumber = 3 Then
-            If Block2_ConstructionStage = 0 Then
-                pb_Block_40.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png")
-            ElseIf Block2_ConstructionStage = 1 Then
-                pb_Block_40.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Landscaping.png")
-            End If
-
-        ElseIf Global_Storage.WorkOrderNumber = 4 Then
+        If Global_Storage.WorkOrderNumber = 4 Then
             If Block10_ConstructionStage = 0 Then
                 pb_Block_40.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png")
             ElseIf Block10_ConstructionStage = 1 Then
@@ -500,12 +493,19 @@ Partial Public Class Work_Order_Map
     End Sub
 
     ''' <summary>
-    ''' Plot 41 is active only in work order 4 and follows Block11 through backhoe, dump truck and
-    ''' level.
+    ''' Plot 41 follows Block2 in work order 3 (backhoe, landscaping) and Block11 in work order 4
+    ''' (backhoe, dump truck, level).
     ''' </summary>
     Private Sub pb_Block_41_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_41.MouseEnter
 
-        If Global_Storage.WorkOrderNumber = 4 Then
+        If Global_Storage.WorkOrderNumber = 3 Then
+            If Block2_ConstructionStage = 0 Then
+                pb_Block_41.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png")
+            ElseIf Block2_ConstructionStage = 1 Then
+                pb_Block_41.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Landscaping.png")
+            End If
+
+        ElseIf Global_Storage.WorkOrderNumber = 4 Then
             If Block11_ConstructionStage = 0 Then
                 pb_Block_41.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png")
             ElseIf Block11_ConstructionStage = 1 Then
