@@ -29,7 +29,7 @@ Public Class StartTests
                  game.Run(New String() {})
              End Sub)
         Assert.IsType(Of Main_Menu_Form)(Assert.Single(firstForms))
-        Dim map = Assert.IsType(Of Work_Order_Map)(Assert.Single(formsAfterNewGame))
+        Assert.IsType(Of Work_Order_Map)(Assert.Single(formsAfterNewGame))
     End Sub
 
 End Class
