@@ -111,9 +111,7 @@ Public Class MapTests
                  Assert.True(codeScreen.IsDisposed)
                  Assert.Equal("02", Showing(Of Work_Order_Map)().lbl_WorderOrder.Text)
                  codeScreen = New Work_Order_Code_Form(storage)
-                 Click(codeScreen.btn_Main_Menu)
-                 Assert.True(codeScreen.IsDisposed)
-                 Assert.NotNull(Showing(Of Main_Menu_Form)())
+                 BackToMenu(codeScreen)
              End Sub)
     End Sub
 

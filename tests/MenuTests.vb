@@ -75,9 +75,7 @@ Public Class MenuTests
                      Assert.False(screen.IsDisposed)
                      Assert.Null(Showing(Of Work_Order_Map)())
                  Next
-                 Click(screen.btn_Main_Menu)
-                 Assert.True(screen.IsDisposed)
-                 Assert.NotNull(Showing(Of Main_Menu_Form)())
+                 BackToMenu(screen)
              End Sub)
     End Sub
 
@@ -103,9 +101,7 @@ Public Class MenuTests
                      Assert.StartsWith("Source:", screen.tb_Source.Text)
                      Click(screen.btn_Next_Fact)
                  Next
-                 Click(screen.btn_Main_Menu)
-                 Assert.True(screen.IsDisposed)
-                 Assert.NotNull(Showing(Of Main_Menu_Form)())
+                 BackToMenu(screen)
              End Sub)
     End Sub
 
@@ -121,9 +117,7 @@ Public Class MenuTests
                      Assert.Equal(title, screen.tb_Title.Text)
                      Click(screen.btn_Next)
                  Next
-                 Click(screen.btn_Main_Menu)
-                 Assert.True(screen.IsDisposed)
-                 Assert.NotNull(Showing(Of Main_Menu_Form)())
+                 BackToMenu(screen)
              End Sub)
     End Sub
 

@@ -56,6 +56,15 @@ Friend Module Player
         Return Application.OpenForms.OfType(Of T)().SingleOrDefault()
     End Function
 
+    ''' <summary>
+    ''' Clicks a screen's Main Menu button: the menu shows again and the screen closes.
+    ''' </summary>
+    Sub BackToMenu(screen As Form)
+        Click(screen.Controls("btn_Main_Menu"))
+        Xunit.Assert.True(screen.IsDisposed)
+        Xunit.Assert.NotNull(Showing(Of Main_Menu_Form)())
+    End Sub
+
     Function Tile(map As Work_Order_Map, number As Integer) As PictureBox
         Return CType(map.Controls("pb_Block_" & number), PictureBox)
     End Function
