@@ -548,10 +548,10 @@ Partial Public Class Work_Order_Map
         ' only runs while the value is above zero, so it cannot drive it negative.
         If Countdown = 0 Then
             My.Computer.Audio.Play(My.Resources.game_over, AudioPlayMode.Background)
-            ' MsgBox waits until the player closes the box. The timer is stopped only after that,
-            ' so the stop comes after the message has been dismissed.
-            MsgBox("Times up")
+            ' MsgBox waits until the player closes the box, and the timer would go on ticking
+            ' meanwhile, so it is stopped before the box is shown.
             WorkDayTimer.Stop()
+            MsgBox("Times up")
         Else
             ' The decrement comes after the label update, so the screen always shows the value
             ' from before this tick.

@@ -142,9 +142,12 @@ Public Class MapTests
                      Tick(map.WorkDayTimer)
                  Next
                  Assert.True(map.WorkDayTimer.Enabled)
-                 ' "Times up" is a modal message box: a timer inside its loop closes it.
+                 ' "Times up" is a modal message box: a timer inside its loop closes it. The work-day
+                 ' timer must already be stopped while the box is open, or it shows the box again.
+                 Dim tickingBehindTheBox As Boolean? = Nothing
                  Dim dismiss As New Timer With {.Interval = 200}
                  AddHandler dismiss.Tick, Sub()
+                                              tickingBehindTheBox = map.WorkDayTimer.Enabled
                                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot map).ToList()
                                                   box.Close()
                                               Next
@@ -153,6 +156,7 @@ Public Class MapTests
                  Tick(map.WorkDayTimer)
                  dismiss.Stop()
                  Assert.Equal("0", map.lbl_Timer.Text)
+                 Assert.False(tickingBehindTheBox)
                  Assert.False(map.WorkDayTimer.Enabled)
              End Sub)
     End Sub
