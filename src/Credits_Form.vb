@@ -13,6 +13,7 @@ Public Class Credits_Form
 
 
     Private Sub Credits_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
         ' Paths are relative, so they resolve against the current working directory, not the
         ' executable's folder.
         pb_Credits.BackgroundImage = Image.FromFile("Images/Buttons/Side_Menus/Credits.png")

@@ -27,6 +27,7 @@ Public Class Enter_Code_Form
 
     End Sub
     Private Sub Enter_Code_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
         pb_Enter_Code.BackgroundImage = Image.FromFile("Images/Buttons/Side_Menus/Enter_Code.png")
         btn_Main_Menu.BackgroundImage = Image.FromFile("Images/Buttons/Side_Menus/Back_To_Main_Menu.png")
         btn_Submit.BackgroundImage = Image.FromFile("Images/Buttons/Side_Menus/Submit_Password.png")

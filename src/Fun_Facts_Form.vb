@@ -27,6 +27,7 @@ Public Class Fun_Facts_Form
     End Sub
 
     Private Sub Fun_Facts_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
         ' Image.FromFile resolves these relative paths against the current working directory and
         ' throws if a file is missing, which would stop Load before any fact appears.
         pb_Fun_Facts.BackgroundImage = Image.FromFile("Images/Buttons/Side_Menus/Fun_Facts.png") 'COMMENT: Display PB Fun facts

@@ -17,6 +17,7 @@ Public Class Main_Menu_Form
     Dim frmFun_Facts As Fun_Facts_Form
 
     Private Sub Main_Menu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
         ' BackgroundLoop repeats the resource until another Play or Stop call, so any Click
         ' handler's cheer ends it.
         My.Computer.Audio.Play(My.Resources.Main_Menu, AudioPlayMode.BackgroundLoop)

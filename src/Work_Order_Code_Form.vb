@@ -31,6 +31,7 @@ Public Class Work_Order_Code_Form
     End Sub
 
     Private Sub Work_Order_Code_Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
 
         ' Paths are relative to the working directory. A missing file makes Image.FromFile throw,
         ' and each loaded file stays locked while its image is in use.

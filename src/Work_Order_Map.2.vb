@@ -35,6 +35,7 @@ Partial Public Class Work_Order_Map
     ''' then the timer.
     ''' </summary>
     Private Sub Work_Order_Map_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        DisposeReplacedImages(Me)
         ' On a new game the order number is forced back to 1 before the layout is chosen. NewGame
         ' is cleared straight away, so a later map built from the same storage keeps whatever
         ' WorkOrderNumber has become instead of resetting again.

@@ -69,6 +69,8 @@ Public Class MapTests
                  MouseEnter(plot)
                  Dim hint = plot.BackgroundImage
                  Assert.NotSame(picture, hint)
+                 ' The picture that the hint replaced is disposed: its size can no longer be read.
+                 Assert.Throws(Of ArgumentException)(Function() picture.Width)
                  MouseLeave(plot)
                  Assert.NotSame(hint, plot.BackgroundImage)
                  Dim grass = Tile(map, 40)
