@@ -86,7 +86,7 @@ Partial Public Class Work_Order_Map
             If Block23_ConstructionStage = 0 And Tractor = True Then
                 Block23_ConstructionStage = Block23_ConstructionStage + 1
                 Me.pb_Block_36.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block23_ConstructionStage = 1 And Landscaping = True Then
                 Block23_ConstructionStage = Block23_ConstructionStage + 1
                 Me.pb_Block_36.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_2_Path_BLock.png")

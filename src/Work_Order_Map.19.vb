@@ -108,7 +108,7 @@ Partial Public Class Work_Order_Map
             If Block24_ConstructionStage = 0 And Tractor = True Then
                 Block24_ConstructionStage += 1
                 pb_Block_51.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block24_ConstructionStage = 1 And Landscaping = True Then
                 Block24_ConstructionStage += 1
                 ' Second and last step for order 5: the counter goes from 1 to 2, adds one to

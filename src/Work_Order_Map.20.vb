@@ -74,12 +74,10 @@ Partial Public Class Work_Order_Map
                 My.Computer.Audio.Play(My.Resources.Try_again, AudioPlayMode.Background)
             End If
         ElseIf Global_Storage.WorkOrderNumber = 5 Then 'work order 5
-            ' The tool checked here is Tractor, while the sound played is the Tape_Measure
-            ' resource.
             If Block25_ConstructionStage = 0 And Tractor = True Then
                 Block25_ConstructionStage += 1
                 pb_Block_57.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block25_ConstructionStage = 1 And Landscaping = True Then
                 Block25_ConstructionStage += 1
                 pb_Block_57.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_2_Path_BLock.png")
@@ -329,7 +327,7 @@ Partial Public Class Work_Order_Map
             If Block26_ConstructionStage = 0 And Tractor = True Then
                 Block26_ConstructionStage += 1
                 pb_Block_62.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block26_ConstructionStage = 1 And Landscaping = True Then
                 Block26_ConstructionStage += 1
                 pb_Block_62.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_2_Path_BLock.png")

@@ -244,7 +244,7 @@ Partial Public Class Work_Order_Map
             If Block27_ConstructionStage = 0 And Tractor = True Then
                 Block27_ConstructionStage += 1
                 pb_Block_66.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block27_ConstructionStage = 1 And Landscaping = True Then
                 Block27_ConstructionStage += 1
                 pb_Block_66.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_2_Path_BLock.png")

@@ -116,7 +116,7 @@ Partial Public Class Work_Order_Map
             If Block28_ConstructionStage = 0 And Tractor = True Then
                 Block28_ConstructionStage = Block28_ConstructionStage + 1
                 pb_Block_72.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, audioplaymode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, audioplaymode.Background)
             ElseIf Block28_ConstructionStage = 1 And Landscaping = True Then
                 Block28_ConstructionStage = Block28_ConstructionStage + 1
                 pb_Block_72.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_2_Path_BLock.png")
@@ -360,7 +360,7 @@ Partial Public Class Work_Order_Map
             If Block8_ConstructionStage = 0 And Tractor = True Then
                 Block8_ConstructionStage = Block8_ConstructionStage + 1
                 pb_Block_76.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, audioplaymode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, audioplaymode.Background)
             ElseIf Block8_ConstructionStage = 1 And Landscaping = True Then
                 Block8_ConstructionStage = Block8_ConstructionStage + 1
                 pb_Block_76.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")

@@ -64,12 +64,12 @@ Partial Public Class Work_Order_Map
             End If
 
         ElseIf Global_Storage.WorkOrderNumber = 5 Then
-            ' Order 5 takes two steps. The first needs the Tractor flag and plays the Tape_Measure
+            ' Order 5 takes two steps. The first needs the Tractor flag and plays the Tractor_Idle
             ' resource.
             If Block19_ConstructionStage = 0 And Tractor = True Then
                 Block19_ConstructionStage = Block19_ConstructionStage + 1
                 pb_Block_77.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block19_ConstructionStage = 1 And Landscaping = True Then
                 Block19_ConstructionStage = Block19_ConstructionStage + 1
                 ' In order 5, squares 77 and 81 end on the T-path picture and squares 78 to 80 end
@@ -117,7 +117,7 @@ Partial Public Class Work_Order_Map
             If Block9_ConstructionStage = 0 And Tractor = True Then
                 Block9_ConstructionStage = Block9_ConstructionStage + 1
                 pb_Block_78.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block9_ConstructionStage = 1 And Landscaping = True Then
                 Block9_ConstructionStage = Block9_ConstructionStage + 1
                 pb_Block_78.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -166,7 +166,7 @@ Partial Public Class Work_Order_Map
             If Block10_ConstructionStage = 0 And Tractor = True Then
                 Block10_ConstructionStage = Block10_ConstructionStage + 1
                 pb_Block_79.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block10_ConstructionStage = 1 And Landscaping = True Then
                 Block10_ConstructionStage = Block10_ConstructionStage + 1
                 pb_Block_79.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -230,7 +230,7 @@ Partial Public Class Work_Order_Map
             If Block11_ConstructionStage = 0 And Tractor = True Then
                 Block11_ConstructionStage = Block11_ConstructionStage + 1
                 pb_Block_80.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block11_ConstructionStage = 1 And Landscaping = True Then
                 Block11_ConstructionStage = Block11_ConstructionStage + 1
                 pb_Block_80.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -296,7 +296,7 @@ Partial Public Class Work_Order_Map
             If Block20_ConstructionStage = 0 And Tractor = True Then
                 Block20_ConstructionStage = Block20_ConstructionStage + 1
                 pb_Block_81.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block20_ConstructionStage = 1 And Landscaping = True Then
                 Block20_ConstructionStage = Block20_ConstructionStage + 1
                 pb_Block_81.BackgroundImage = System.Drawing.Image.FromFile("Images/Blocks/Dirt_Grass_T_Path_BLock.png")

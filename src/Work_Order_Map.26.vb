@@ -68,8 +68,7 @@ Partial Public Class Work_Order_Map
             If Block14_ConstructionStage = 0 And Tractor = True Then
                 Block14_ConstructionStage += 1
                 pb_Block_85.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                ' Plays the Tape_Measure resource for the Tractor step.
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block14_ConstructionStage = 1 And Landscaping = True Then
                 Block14_ConstructionStage += 1
                 pb_Block_85.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -135,7 +134,7 @@ Partial Public Class Work_Order_Map
             If Block15_ConstructionStage = 0 And Tractor = True Then
                 Block15_ConstructionStage += 1
                 pb_Block_86.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block15_ConstructionStage = 1 And Landscaping = True Then
                 Block15_ConstructionStage += 1
                 pb_Block_86.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -207,7 +206,7 @@ Partial Public Class Work_Order_Map
             If Block21_ConstructionStage = 0 And Tractor = True Then
                 Block21_ConstructionStage += 1
                 pb_Block_87.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block21_ConstructionStage = 1 And Landscaping = True Then
                 Block21_ConstructionStage += 1
                 ' This tile gets the T-shaped path picture in order 5, while tiles 85, 86 and 88
@@ -303,7 +302,7 @@ Partial Public Class Work_Order_Map
             If Block16_ConstructionStage = 0 And Tractor = True Then
                 Block16_ConstructionStage += 1
                 pb_Block_88.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block16_ConstructionStage = 1 And Landscaping = True Then
                 Block16_ConstructionStage += 1
                 pb_Block_88.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")

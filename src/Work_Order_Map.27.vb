@@ -114,7 +114,7 @@ Partial Public Class Work_Order_Map
             If Block17_ConstructionStage = 0 And Tractor = True Then
                 Block17_ConstructionStage = Block17_ConstructionStage + 1 'incerement block construction
                 Me.pb_Block_89.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block17_ConstructionStage = 1 And Landscaping = True Then
                 Block17_ConstructionStage = Block17_ConstructionStage + 1 'incerement block construction
                 Me.pb_Block_89.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
@@ -164,7 +164,7 @@ Partial Public Class Work_Order_Map
             If Block18_ConstructionStage = 0 And Tractor = True Then
                 Block18_ConstructionStage = Block18_ConstructionStage + 1 'incerement block construction
                 Me.pb_Block_90.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
-                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+                My.Computer.Audio.Play(My.Resources.Tractor_Idle, AudioPlayMode.Background)
             ElseIf Block18_ConstructionStage = 1 And Landscaping = True Then
                 Block18_ConstructionStage = Block18_ConstructionStage + 1 'incerement block construction
                 Me.pb_Block_90.BackgroundImage = Image.FromFile("Images/Blocks/Dirt_Grass_Path_BLock.png")
