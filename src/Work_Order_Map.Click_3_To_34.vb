@@ -4,6 +4,108 @@ Partial Public Class Work_Order_Map
     'Global variable definitions.
 
     ''' <summary>
+    ''' Five-step build for Block71 in order 4. Each click is accepted only when the stage equals
+    ''' the step's position and that step's tool flag is set.
+    ''' </summary>
+    Private Sub pb_Block_3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pb_Block_3.Click
+        ' Clicks in any other order fall through with no state change and no sound.
+        If Global_Storage.WorkOrderNumber = 4 Then
+            ' VB's And evaluates both sides, unlike AndAlso, which is harmless here because both
+            ' sides are plain field reads. Because the stage is tested with the tool, holding the
+            ' right tool for a later step still fails. For example, stage 0 with only Cement set
+            ' skips every branch and reaches the retry sound.
+            If Block71_ConstructionStage = 0 And Tape_Measure = True Then 'row 2, col 5
+                ' Each accepted click adds exactly one, so the steps can only be taken in order: 0
+                ' to 1 with Tape_Measure, then Cement, Level and PaintBrush, and finally 4 to 5
+                ' with Landscaping.
+                Block71_ConstructionStage = Block71_ConstructionStage + 1
+                pb_Block_3.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Grass_2_Block.png") 'changes picture box of block
+
+                ' Background mode returns at once, so the handler finishes and the new picture
+                ' shows while the sound plays.
+                My.Computer.Audio.Play(My.Resources.Tape_Measure, AudioPlayMode.Background)
+            ElseIf Block71_ConstructionStage = 1 And Cement = True Then
+                Block71_ConstructionStage = Block71_ConstructionStage + 1
+                ' Second step: stage 1 becomes 2 and shows Clay_Block.png, with the cement sound.
+                pb_Block_3.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Clay_Block.png") 'changes picture box of block
+
+                My.Computer.Audio.Play(My.Resources.Cement, AudioPlayMode.Background)
+
+            ElseIf Block71_ConstructionStage = 2 And Level = True Then
+                Block71_ConstructionStage = Block71_ConstructionStage + 1
+                ' Third step: stage 2 becomes 3 and shows Desert_Block.png, with the level sound.
+                pb_Block_3.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Desert_Block.png") 'changes picture box of block
+
+                My.Computer.Audio.Play(My.Resources.Level, AudioPlayMode.Background)
+            ElseIf Block71_ConstructionStage = 3 And PaintBrush = True Then
+                Block71_ConstructionStage = Block71_ConstructionStage + 1
+                ' Fourth step: stage 3 becomes 4 and shows Grain_Block.png, with the painting
+                ' sound.
+                pb_Block_3.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Grain_Block.png") 'changes picture box of block
+
+                My.Computer.Audio.Play(My.Resources.Painting, AudioPlayMode.Background)
+            ElseIf Block71_ConstructionStage = 4 And Landscaping = True Then
+                Block71_ConstructionStage = Block71_ConstructionStage + 1
+                ' The finished picture comes from the Building_Blocks folder rather than Blocks,
+                ' so it differs from every in-progress picture.
+                pb_Block_3.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Building_Blocks/Sea_2_Dock.png") 'changes picture box of block
+
+                My.Computer.Audio.Play(My.Resources.Landscaping, AudioPlayMode.Background)
+                ' The progress count is added before the check call, so WorkOrderCompletedCheck
+                ' already counts this tile as done.
+                Global_Storage.BlockConstructionProgress = Global_Storage.BlockConstructionProgress + 1
+                ' Disabling the picture box stops further Click events on it. Stage 5 is then
+                ' never clicked again, and the progress counter rises only once for this tile.
+                pb_Block_3.Enabled = False
+                ' This call comes last, after the count and the disable, so whatever it reads sees
+                ' the tile in its finished state.
+                WorkOrderCompletedCheck()
+            Else
+                ' Every other pairing of stage and tool lands here. The stage and picture stay the
+                ' same, and only the retry sound plays.
+                My.Computer.Audio.Play(My.Resources.Try_again, AudioPlayMode.Background)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Two-step build for Block1 in order 6: Backhoe first, then Landscaping.
+    ''' </summary>
+    Private Sub pb_Block_7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pb_Block_7.Click
+        If Global_Storage.WorkOrderNumber = 6 Then
+            ' Trace: at stage 0 with Backhoe set, Block1 becomes 1 and shows Clay_2_Block.png.
+            ' With Landscaping at 1 it becomes 2 and the tile is finished. Landscaping at stage 0
+            ' fails both tests and plays the retry sound.
+            If Block1_ConstructionStage = 0 And Backhoe = True Then
+                Block1_ConstructionStage = Block1_ConstructionStage + 1
+                pb_Block_7.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Clay_2_Block.png") 'changes picture box of block
+
+                ' The backhoe sound plays in the background, so the handler returns at once.
+                My.Computer.Audio.Play(My.Resources.Backhoe_Idle, AudioPlayMode.Background)
+            ElseIf Block1_ConstructionStage = 1 And Landscaping = True Then
+                Block1_ConstructionStage = Block1_ConstructionStage + 1
+                ' Forest_Block.png is the finished picture here. Unlike pb_Block_3, this tile ends
+                ' on a picture from the Blocks folder.
+                pb_Block_7.BackgroundImage = Global.System.Drawing.Image.FromFile("Images/Blocks/Forest_Block.png") 'changes picture box of block
+
+                My.Computer.Audio.Play(My.Resources.Landscaping, AudioPlayMode.Background)
+                ' This adds one toward the order's total before the completion check runs, the
+                ' same order of steps as pb_Block_3.
+                Global_Storage.BlockConstructionProgress = Global_Storage.BlockConstructionProgress + 1
+                ' Disabling the tile blocks a second Landscaping click, which would otherwise fall
+                ' to the retry branch now that the stage is 2.
+                pb_Block_7.Enabled = False
+                ' Called only on the finishing click, so the completion check runs once per
+                ' finished tile.
+                WorkOrderCompletedCheck()
+            Else
+                ' A wrong tool or an out-of-order click changes nothing but plays the retry sound.
+                My.Computer.Audio.Play(My.Resources.Try_again, AudioPlayMode.Background)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Order 6 tile: Backhoe, then Mixer, then Level, turning the picture to Clay_2, Clay and then
     ''' Sidewalk. A click while any other order is active does nothing at all, not even the retry
     ''' sound.

@@ -9,6 +9,56 @@ Partial Public Class Work_Order_Map
 #Region "WorkOrderMapZone"
 
     ''' <summary>
+    ''' Acts only when Global_Storage.WorkOrderNumber is 4 and reads Block71_ConstructionStage. For
+    ''' any other order number the handler does nothing, and the tile keeps whatever picture it was
+    ''' last given.
+    ''' </summary>
+    Private Sub pb_Block_3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_Block_3.MouseEnter
+        If Global_Storage.WorkOrderNumber = 4 Then
+            ' The If lines are tested from top to bottom, and each match ends the handler with
+            ' Exit Sub, so at most one prompt is loaded. A stage of 2, for example, fails the 0
+            ' and 1 tests, loads Use_Level.png and returns. A stage outside 0 to 4 matches
+            ' nothing, and the picture stays as it was.
+            If Block71_ConstructionStage = 0 Then pb_Block_3.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Tape_Measure.png") : Exit Sub
+            If Block71_ConstructionStage = 1 Then pb_Block_3.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Cement.png") : Exit Sub
+            If Block71_ConstructionStage = 2 Then pb_Block_3.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Level.png") : Exit Sub
+            If Block71_ConstructionStage = 3 Then pb_Block_3.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_PaintBrush.png") : Exit Sub
+            ' Stage 4 is the highest value this handler answers. The prompt replaces the terrain
+            ' picture itself rather than drawing over it, and nothing in these handlers puts the
+            ' terrain back when the pointer leaves.
+            If Block71_ConstructionStage = 4 Then pb_Block_3.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Landscaping.png") : Exit Sub
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Responds only under work order 6 and reads Block1_ConstructionStage with two stages. A value
+    ''' of 0 shows the backhoe prompt, a value of 1 shows the landscaping prompt, and any other
+    ''' value leaves the tile alone.
+    ''' </summary>
+    Private Sub pb_Block_7_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_Block_7.MouseEnter
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block1_ConstructionStage = 0 Then pb_Block_7.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png") : Exit Sub
+            If Block1_ConstructionStage = 1 Then pb_Block_7.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Landscaping.png") : Exit Sub
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Follows the same pattern as the tile 7 handler but reads Block21_ConstructionStage across
+    ''' three stages: 0 shows the backhoe, 1 the mixer and 2 the level. A stage of 3 or more, or a
+    ''' negative one, matches no line and leaves the construction picture from WorkOrder6 in place.
+    ''' </summary>
+    Private Sub pb_Block_8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_Block_8.MouseEnter
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block21_ConstructionStage = 0 Then pb_Block_8.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Backhoe.png") : Exit Sub
+            If Block21_ConstructionStage = 1 Then pb_Block_8.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Mixer.png") : Exit Sub
+            ' Adding a stage means appending another If line below this one. Because every earlier
+            ' line exits on a match, a new line is reached only by values that none of the earlier
+            ' tests took.
+            If Block21_ConstructionStage = 2 Then pb_Block_8.BackgroundImage = Image.FromFile("Images/Mouse_Over/Use_Level.png") : Exit Sub
+        End If
+    End Sub
+
+    ''' <summary>
     ''' On hover, plot 9 shows a hint only during work order 6, where it follows Block2 through two
     ''' steps: stage 0 asks for the backhoe and stage 1 for landscaping. Any other order or stage
     ''' leaves the background as it was, so the picture from an earlier hover stays.

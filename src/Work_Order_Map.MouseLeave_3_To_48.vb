@@ -2,6 +2,233 @@ Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Restores pb_Block_3 to the picture of its plot's present stage when the pointer leaves,
+    ''' reading Block71 during work order 4. In any other order the image is not touched.
+    ''' </summary>
+    Private Sub pb_Block_3_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_3.MouseLeave
+        If Global_Storage.WorkOrderNumber = 4 Then
+            ' Stage 0 shows the bare construction plot, and each later stage up to 4 shows the
+            ' ground image for that step; for example, Block71 at 2 loads Clay_Block.png. Values
+            ' above 4 match nothing and leave the tile's current image in place.
+            If Block71_ConstructionStage = 0 Then
+                ' Each branch reads the file from disk on every leave event, so a missing or
+                ' misnamed image raises an exception at that moment rather than when the form
+                ' loads.
+                pb_Block_3.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block71_ConstructionStage = 1 Then
+                pb_Block_3.BackgroundImage = Image.FromFile("Images/Blocks/Grass_2_Block.png")
+            ElseIf Block71_ConstructionStage = 2 Then
+                pb_Block_3.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            ElseIf Block71_ConstructionStage = 3 Then
+                pb_Block_3.BackgroundImage = Image.FromFile("Images/Blocks/Desert_Block.png")
+            ElseIf Block71_ConstructionStage = 4 Then
+                pb_Block_3.BackgroundImage = Image.FromFile("Images/Blocks/Grain_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_7 reads Block1 during work order 6 as a two-stage plot: the construction block at
+    ''' stage 0 and Clay_2_Block at stage 1.
+    ''' </summary>
+    Private Sub pb_Block_7_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_7.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block1_ConstructionStage = 0 Then
+                pb_Block_7.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block1_ConstructionStage = 1 Then
+                pb_Block_7.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_8 reads Block21 in work order 6 and adds a third image, Clay_Block, for stage 2.
+    ''' </summary>
+    Private Sub pb_Block_8_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_8.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block21_ConstructionStage = 0 Then
+                pb_Block_8.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block21_ConstructionStage = 1 Then
+                pb_Block_8.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            ElseIf Block21_ConstructionStage = 2 Then
+                pb_Block_8.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_9 restores Block2's image in work order 6. pb_Block_32 reads the same counter in
+    ''' work order 4 with four images instead of two.
+    ''' </summary>
+    Private Sub pb_Block_9_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_9.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block2_ConstructionStage = 0 Then
+                pb_Block_9.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block2_ConstructionStage = 1 Then
+                pb_Block_9.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_19 reads Block1 in work order 3. Block1 is also read by pb_Block_7, pb_Block_21 and
+    ''' pb_Block_31 in orders 6, 5 and 4, so the counter stands for whichever plot the active order
+    ''' assigns to it.
+    ''' </summary>
+    Private Sub pb_Block_19_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_19.MouseLeave
+        If Global_Storage.WorkOrderNumber = 3 Then
+            If Block1_ConstructionStage = 0 Then
+                pb_Block_19.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block1_ConstructionStage = 1 Then
+                pb_Block_19.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_21 stands for Block1 in work order 5 and Block3 in work order 6.
+    ''' </summary>
+    Private Sub pb_Block_21_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_21.MouseLeave
+        If Global_Storage.WorkOrderNumber = 5 Then
+            ' Order 5 has six images for stages 0 to 5; for example, a value of 4 loads
+            ' Grasslands_Block.png and 5 loads Grain_Block.png.
+            If Block1_ConstructionStage = 0 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block1_ConstructionStage = 1 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Grass_2_Block.png")
+            ElseIf Block1_ConstructionStage = 2 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            ElseIf Block1_ConstructionStage = 3 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Desert_Block.png")
+            ElseIf Block1_ConstructionStage = 4 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Grasslands_Block.png")
+            ElseIf Block1_ConstructionStage = 5 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Grain_Block.png")
+            End If
+        ElseIf Global_Storage.WorkOrderNumber = 6 Then
+            If Block3_ConstructionStage = 0 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block3_ConstructionStage = 1 Then
+                pb_Block_21.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_22 restores Block4 in work order 6: the construction block, then Clay_2_Block.
+    ''' </summary>
+    Private Sub pb_Block_22_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_22.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block4_ConstructionStage = 0 Then
+                pb_Block_22.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block4_ConstructionStage = 1 Then
+                pb_Block_22.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_23 uses Block22 in work order 6 with three images, the same table pb_Block_8 uses
+    ''' with Block21.
+    ''' </summary>
+    Private Sub pb_Block_23_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_23.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block22_ConstructionStage = 0 Then
+                pb_Block_23.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block22_ConstructionStage = 1 Then
+                pb_Block_23.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            ElseIf Block22_ConstructionStage = 2 Then
+                pb_Block_23.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_24 restores Block5 in work order 6 as a two-image plot.
+    ''' </summary>
+    Private Sub pb_Block_24_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_24.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block5_ConstructionStage = 0 Then
+                pb_Block_24.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block5_ConstructionStage = 1 Then
+                pb_Block_24.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_25 restores Block6 in work order 6, while the enter handler of pb_Block_101 reads
+    ''' Block6 in work order 3.
+    ''' </summary>
+    Private Sub pb_Block_25_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_25.MouseLeave
+        If Global_Storage.WorkOrderNumber = 6 Then
+            If Block6_ConstructionStage = 0 Then
+                pb_Block_25.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block6_ConstructionStage = 1 Then
+                pb_Block_25.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_28 follows the same five-image table as pb_Block_3, driven by Block69 in work order
+    ''' 4.
+    ''' </summary>
+    Private Sub pb_Block_28_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_28.MouseLeave
+        If Global_Storage.WorkOrderNumber = 4 Then
+            If Block69_ConstructionStage = 0 Then
+                pb_Block_28.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block69_ConstructionStage = 1 Then
+                pb_Block_28.BackgroundImage = Image.FromFile("Images/Blocks/Grass_2_Block.png")
+            ElseIf Block69_ConstructionStage = 2 Then
+                pb_Block_28.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            ElseIf Block69_ConstructionStage = 3 Then
+                pb_Block_28.BackgroundImage = Image.FromFile("Images/Blocks/Desert_Block.png")
+            ElseIf Block69_ConstructionStage = 4 Then
+                pb_Block_28.BackgroundImage = Image.FromFile("Images/Blocks/Grain_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_31 restores Block1 in work order 4 with four images, for stages 0 to 3.
+    ''' </summary>
+    Private Sub pb_Block_31_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_31.MouseLeave
+        If Global_Storage.WorkOrderNumber = 4 Then
+            ' Unlike the order 5 table on pb_Block_21, stage 1 here maps to Clay_2_Block rather
+            ' than Grass_2_Block, so the same stage number yields a different ground in each
+            ' order.
+            If Block1_ConstructionStage = 0 Then
+                pb_Block_31.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block1_ConstructionStage = 1 Then
+                pb_Block_31.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            ElseIf Block1_ConstructionStage = 2 Then
+                pb_Block_31.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            ElseIf Block1_ConstructionStage = 3 Then
+                pb_Block_31.BackgroundImage = Image.FromFile("Images/Blocks/Desert_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' pb_Block_32 restores Block2 in work order 4 through the same four-image table as
+    ''' pb_Block_31, so the two tiles show matching ground at equal stages.
+    ''' </summary>
+    Private Sub pb_Block_32_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_32.MouseLeave
+        If Global_Storage.WorkOrderNumber = 4 Then
+            If Block2_ConstructionStage = 0 Then
+                pb_Block_32.BackgroundImage = Image.FromFile("Images/Blocks/Construction_Block.png")
+            ElseIf Block2_ConstructionStage = 1 Then
+                pb_Block_32.BackgroundImage = Image.FromFile("Images/Blocks/Clay_2_Block.png")
+            ElseIf Block2_ConstructionStage = 2 Then
+                pb_Block_32.BackgroundImage = Image.FromFile("Images/Blocks/Clay_Block.png")
+            ElseIf Block2_ConstructionStage = 3 Then
+                pb_Block_32.BackgroundImage = Image.FromFile("Images/Blocks/Desert_Block.png")
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Restores a map tile's picture when the pointer leaves it. Each handler reads the shared
     ''' Global_Storage.WorkOrderNumber to decide which block's stage counter the tile stands for,
     ''' then maps that counter to an image file. The handlers only read the stage counters and never
