@@ -1,10 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    '------------------------------------------------------------------------------------------------
-    'this section is dedicated to the setting of global variables
-
-
     ''' <summary>
     ''' Moves pb_Block_102 one step. In work order 2 it uses Block14, and in work order 4 it uses
     ''' Block57. In any other work order the click does nothing, not even the try-again sound.

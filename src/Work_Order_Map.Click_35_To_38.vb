@@ -1,15 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'used to communicate between forms
-    '---------------------------------------
-    'used to tell which tool has been chosen from the inventory
-    '---------------------------------------
-
-    'Declaring variables that dictate the number of steps needed for each tool needed for completion (0-based).
-
-    '----------------------------------------------------
-
     ''' <summary>
     ''' Reacts only when work order 4 is active; under any other work order a click does nothing at
     ''' all, not even the retry sound.

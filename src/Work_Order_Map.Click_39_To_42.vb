@@ -1,5 +1,3 @@
-Imports System.Media
-
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Global variable definitions.
-
     ''' <summary>
     ''' Five-step build for Block71 in order 4. Each click is accepted only when the stage equals
     ''' the step's position and that step's tool flag is set.

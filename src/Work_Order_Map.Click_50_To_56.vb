@@ -1,12 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Global Variables
-
-    'Construction Status Variables
-
-    'Construction Status Variables For Each Block
-
 #Region "Block Click"
     ''' <summary>
     ''' pb_Block_50 is the square for Block2 in work order 1 (backhoe, then landscaping) and for

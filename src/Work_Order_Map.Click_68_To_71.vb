@@ -1,9 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-#End Region
 #Region "Block 68"
     ''' <summary>
     ''' Branches first on WorkOrderNumber, then on the block's stage. Because each ElseIf tests the

@@ -1,10 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Global Variables
-
-    'Workorder variables (used by all Work Orders)
-
     ''' <summary>
     ''' The handler first branches on WorkOrderNumber to choose the step sequence and counter for
     ''' this tile. It then runs an If/ElseIf chain in which each branch needs the exact stage and

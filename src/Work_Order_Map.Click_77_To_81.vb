@@ -1,6 +1,3 @@
-Imports System.Media
-Imports Microsoft.VisualBasic.Devices
-
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 

@@ -1,12 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Variables to show whether or not a player has picked up an item
-
-    'Variables to store the construction stage of each block
-    'Construction Stage = 0 means that nothing has been added to the block
-    'You can use these numbers to check does a player have the correct tool to add to a block, does the block have enough tools added to it yet, etc
-
     ''' <summary>
     ''' The outer If picks the block by work order: 3 uses Block17, 5 uses Block12 and 6 uses
     ''' Block35. Any other work order falls through with no change and no sound. Inside, the ElseIf

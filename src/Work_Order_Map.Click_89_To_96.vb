@@ -1,8 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'The Global_Storage object "shares" data from the Work_Order_map to another form
-
     ''' <summary>
     ''' One map square serving four work orders. Global_Storage.WorkOrderNumber picks which counter
     ''' and which tool sequence apply. Any other number, such as 6 for this square, falls through

@@ -1,13 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Creating block storage
-
-    'Storage to see what phase of construction the blocks are in at.
-
-
-#Region "WorkOrderMapZone"
-
     ''' <summary>
     ''' Acts only when Global_Storage.WorkOrderNumber is 4 and reads Block71_ConstructionStage. For
     ''' any other order number the handler does nothing, and the tile keeps whatever picture it was
@@ -658,7 +651,5 @@ Partial Public Class Work_Order_Map
         End If
 
     End Sub
-
-#End Region
 
 End Class

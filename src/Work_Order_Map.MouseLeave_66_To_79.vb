@@ -1,11 +1,6 @@
 Partial Public Class Work_Order_Map
     Inherits System.Windows.Forms.Form
 
-    'Global Storage
-
-
-#Region "Range 10"
-
     ''' <summary>
     ''' Reads Global_Storage.WorkOrderNumber first, so Global_Storage must be set before the pointer
     ''' can leave any tile, or the read throws NullReferenceException. The work order picks which
@@ -498,8 +493,6 @@ Partial Public Class Work_Order_Map
             End If
         End If
     End Sub
-
-#End Region
 
 
 End Class
