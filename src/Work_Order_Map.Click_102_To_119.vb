@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Moves pb_Block_102 one step. In work order 2 it uses Block14, and in work order 4 it uses

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Reacts only when work order 4 is active; under any other work order a click does nothing at

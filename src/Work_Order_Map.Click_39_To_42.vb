@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     '   Block 39   
     Private Sub pb_Block_39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_Block_39.Click

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Five-step build for Block71 in order 4. Each click is accepted only when the stage equals

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' pb_Block_43 takes part in work orders 2, 4 and 5, with a separate counter and tool sequence

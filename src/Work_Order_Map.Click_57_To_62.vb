@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Runs the tile for orders 2, 4 and 5 only. Under orders 1 and 3 a click does nothing, not

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handles tile 63. Which counter advances depends on the work order: order 3 uses Block30 (six

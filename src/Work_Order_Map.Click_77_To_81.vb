@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handles work orders 3, 4 and 5 for this square. Under any other order number no branch runs,

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The outer If picks the block by work order: 3 uses Block17, 5 uses Block12 and 6 uses

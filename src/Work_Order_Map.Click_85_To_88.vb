@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Tile 85 stands for block 19 in order 3, block 63 in order 4, and block 14 in orders 5 and 6.

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' One map square serving four work orders. Global_Storage.WorkOrderNumber picks which counter

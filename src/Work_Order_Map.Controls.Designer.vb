@@ -1,5 +1,4 @@
 Partial Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents pb_Block_2 As System.Windows.Forms.PictureBox
     Friend WithEvents pb_Block_3 As System.Windows.Forms.PictureBox

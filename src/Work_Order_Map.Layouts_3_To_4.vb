@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Paints the grassland layout by giving each of the 120 squares, pb_Block_1 to pb_Block_120 in

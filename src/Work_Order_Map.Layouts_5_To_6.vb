@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Paints a 120-tile map with terrain pictures for one of two fixed layouts, and swaps a

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Acts only when Global_Storage.WorkOrderNumber is 4 and reads Block71_ConstructionStage. For

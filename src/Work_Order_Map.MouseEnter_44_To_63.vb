@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
 	''' <summary>
 	''' Shows a hover hint on each map plot. When the pointer enters a plot's picture box, its

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits Form
 
     ''' <summary>
     ''' Shows on tile 64 the tool needed next, and only while work order 4 is active. The tile

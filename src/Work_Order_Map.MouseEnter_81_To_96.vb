@@ -1,7 +1,6 @@
 Option Strict On
 
 Partial Public Class Work_Order_Map
-    Inherits Form
 
 #Region "        Mouse Hover Events"
 

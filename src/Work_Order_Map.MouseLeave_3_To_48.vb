@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Restores pb_Block_3 to the picture of its plot's present stage when the pointer leaves,

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Tile 49 takes part only in work order 4. Under any other order, leaving it keeps whatever

@@ -1,5 +1,4 @@
 Partial Public Class Work_Order_Map
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Reads Global_Storage.WorkOrderNumber first, so Global_Storage must be set before the pointer
