@@ -145,7 +145,7 @@ Partial Class Work_Order_Map
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents lbl_Timer As System.Windows.Forms.Label
-    Friend WithEvents lbl_Selected_Eqipment As System.Windows.Forms.Label
-    Friend WithEvents lbl_WorderOrder As System.Windows.Forms.Label
+    Friend WithEvents lbl_Selected_Equipment As System.Windows.Forms.Label
+    Friend WithEvents lbl_WorkOrder As System.Windows.Forms.Label
     Friend WithEvents WorkDayTimer As System.Windows.Forms.Timer
 End Class

@@ -152,8 +152,8 @@ Partial Class Work_Order_Map
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.lbl_Timer = New System.Windows.Forms.Label()
-        Me.lbl_Selected_Eqipment = New System.Windows.Forms.Label()
-        Me.lbl_WorderOrder = New System.Windows.Forms.Label()
+        Me.lbl_Selected_Equipment = New System.Windows.Forms.Label()
+        Me.lbl_WorkOrder = New System.Windows.Forms.Label()
         Me.WorkDayTimer = New System.Windows.Forms.Timer(Me.components)
         CType(Me.btn_Tractor, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.btn_Tape_Measure, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1757,29 +1757,29 @@ Partial Class Work_Order_Map
         Me.lbl_Timer.TabIndex = 144
         Me.lbl_Timer.Text = "000"
         '
-        'lbl_Selected_Eqipment
+        'lbl_Selected_Equipment
         '
-        Me.lbl_Selected_Eqipment.AutoSize = True
-        Me.lbl_Selected_Eqipment.BackColor = System.Drawing.Color.White
-        Me.lbl_Selected_Eqipment.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbl_Selected_Eqipment.ForeColor = System.Drawing.Color.Gold
-        Me.lbl_Selected_Eqipment.Location = New System.Drawing.Point(573, 608)
-        Me.lbl_Selected_Eqipment.Name = "lbl_Selected_Eqipment"
-        Me.lbl_Selected_Eqipment.Size = New System.Drawing.Size(124, 22)
-        Me.lbl_Selected_Eqipment.TabIndex = 145
-        Me.lbl_Selected_Eqipment.Text = "Dump Truck"
+        Me.lbl_Selected_Equipment.AutoSize = True
+        Me.lbl_Selected_Equipment.BackColor = System.Drawing.Color.White
+        Me.lbl_Selected_Equipment.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_Selected_Equipment.ForeColor = System.Drawing.Color.Gold
+        Me.lbl_Selected_Equipment.Location = New System.Drawing.Point(573, 608)
+        Me.lbl_Selected_Equipment.Name = "lbl_Selected_Equipment"
+        Me.lbl_Selected_Equipment.Size = New System.Drawing.Size(124, 22)
+        Me.lbl_Selected_Equipment.TabIndex = 145
+        Me.lbl_Selected_Equipment.Text = "Dump Truck"
         '
-        'lbl_WorderOrder
+        'lbl_WorkOrder
         '
-        Me.lbl_WorderOrder.AutoSize = True
-        Me.lbl_WorderOrder.BackColor = System.Drawing.Color.White
-        Me.lbl_WorderOrder.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbl_WorderOrder.ForeColor = System.Drawing.Color.Gold
-        Me.lbl_WorderOrder.Location = New System.Drawing.Point(903, 608)
-        Me.lbl_WorderOrder.Name = "lbl_WorderOrder"
-        Me.lbl_WorderOrder.Size = New System.Drawing.Size(32, 22)
-        Me.lbl_WorderOrder.TabIndex = 146
-        Me.lbl_WorderOrder.Text = "00"
+        Me.lbl_WorkOrder.AutoSize = True
+        Me.lbl_WorkOrder.BackColor = System.Drawing.Color.White
+        Me.lbl_WorkOrder.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_WorkOrder.ForeColor = System.Drawing.Color.Gold
+        Me.lbl_WorkOrder.Location = New System.Drawing.Point(903, 608)
+        Me.lbl_WorkOrder.Name = "lbl_WorkOrder"
+        Me.lbl_WorkOrder.Size = New System.Drawing.Size(32, 22)
+        Me.lbl_WorkOrder.TabIndex = 146
+        Me.lbl_WorkOrder.Text = "00"
         '
         'WorkDayTimer
         '
@@ -1793,8 +1793,8 @@ Partial Class Work_Order_Map
         Me.BackgroundImage = My.Resources.Resources.Background_GUI1
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(1018, 744)
-        Me.Controls.Add(Me.lbl_WorderOrder)
-        Me.Controls.Add(Me.lbl_Selected_Eqipment)
+        Me.Controls.Add(Me.lbl_WorkOrder)
+        Me.Controls.Add(Me.lbl_Selected_Equipment)
         Me.Controls.Add(Me.lbl_Timer)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label11)

@@ -6,7 +6,7 @@ Partial Public Class Work_Order_Map
     ''' the process's current directory. Image.FromFile throws FileNotFoundException when an image
     ''' is missing.
     ''' </summary>
-    Public Sub UpgradeButtonState()
+    Public Sub UpdateButtonState()
         ' A Boolean has only two values, so exactly one branch of each pair runs. The NotUsed and
         ' InUse folders hold files with the same names, so only the folder differs between the two
         ' pictures.
@@ -96,18 +96,18 @@ Partial Public Class Work_Order_Map
         ' motor-off sound plays instead of the go-to-work sound.
         If Backhoe = False Then
             Backhoe = True
-            lbl_Selected_Eqipment.Text = "Backhoe"
+            lbl_Selected_Equipment.Text = "Backhoe"
             ' Background mode returns at once, so the click does not wait for the sound. A later
             ' Play call replaces a sound that is still playing.
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Backhoe = True Then
             Backhoe = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
         ' Switching off every other flag keeps the one-selection rule. For example, with Crane
-        ' selected, a click here sets Backhoe to True and Crane to False, and UpgradeButtonState
+        ' selected, a click here sets Backhoe to True and Crane to False, and UpdateButtonState
         ' then swaps both pictures. When this click deselects, the other flags are already False,
         ' so nothing more needs clearing.
         If Backhoe = True Then
@@ -125,7 +125,7 @@ Partial Public Class Work_Order_Map
         End If
         ' The redraw runs after all flags have been settled, so the pictures never show two
         ' selected buttons.
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -134,11 +134,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Cement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cement.Click
         If Cement = False Then
             Cement = True
-            lbl_Selected_Eqipment.Text = "Cement"
+            lbl_Selected_Equipment.Text = "Cement"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Cement = True Then
             Cement = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -155,7 +155,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -164,11 +164,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Crane_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Crane.Click
         If Crane = False Then
             Crane = True
-            lbl_Selected_Eqipment.Text = "Crane"
+            lbl_Selected_Equipment.Text = "Crane"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Crane = True Then
             Crane = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -185,7 +185,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -195,11 +195,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_DumpTruck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DumpTruck.Click
         If DumpTruck = False Then
             DumpTruck = True
-            lbl_Selected_Eqipment.Text = "DumpTruck"
+            lbl_Selected_Equipment.Text = "DumpTruck"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf DumpTruck = True Then
             DumpTruck = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -216,7 +216,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -225,11 +225,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Forklift_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Forklift.Click
         If Forklift = False Then
             Forklift = True
-            lbl_Selected_Eqipment.Text = "Forklift"
+            lbl_Selected_Equipment.Text = "Forklift"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Forklift = True Then
             Forklift = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -246,7 +246,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -255,11 +255,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Landscaping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Landscaping.Click
         If Landscaping = False Then
             Landscaping = True
-            lbl_Selected_Eqipment.Text = "Landscaping"
+            lbl_Selected_Equipment.Text = "Landscaping"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Landscaping = True Then
             Landscaping = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -276,7 +276,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -285,11 +285,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Level_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Level.Click
         If Level = False Then
             Level = True
-            lbl_Selected_Eqipment.Text = "Level"
+            lbl_Selected_Equipment.Text = "Level"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Level = True Then
             Level = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -306,7 +306,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -315,11 +315,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Mixer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Mixer.Click
         If Mixer = False Then
             Mixer = True
-            lbl_Selected_Eqipment.Text = "Mixer"
+            lbl_Selected_Equipment.Text = "Mixer"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Mixer = True Then
             Mixer = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -336,7 +336,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -346,11 +346,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Multi_Meter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Multi_Meter.Click
         If Multi_Meter = False Then
             Multi_Meter = True
-            lbl_Selected_Eqipment.Text = "Multi Meter"
+            lbl_Selected_Equipment.Text = "Multi Meter"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Multi_Meter = True Then
             Multi_Meter = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -367,7 +367,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -376,11 +376,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_PaintBrush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_PaintBrush.Click
         If PaintBrush = False Then
             PaintBrush = True
-            lbl_Selected_Eqipment.Text = "Paint Brush"
+            lbl_Selected_Equipment.Text = "Paint Brush"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf PaintBrush = True Then
             PaintBrush = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -397,7 +397,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -406,11 +406,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Tape_Measure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Tape_Measure.Click
         If Tape_Measure = False Then
             Tape_Measure = True
-            lbl_Selected_Eqipment.Text = "Tape Measure"
+            lbl_Selected_Equipment.Text = "Tape Measure"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Tape_Measure = True Then
             Tape_Measure = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -427,7 +427,7 @@ Partial Public Class Work_Order_Map
             Backhoe = False
             Tractor = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>
@@ -436,11 +436,11 @@ Partial Public Class Work_Order_Map
     Private Sub btn_Tractor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Tractor.Click
         If Tractor = False Then
             Tractor = True
-            lbl_Selected_Eqipment.Text = "Tractor"
+            lbl_Selected_Equipment.Text = "Tractor"
             My.Computer.Audio.Play(My.Resources.Go_To_Work, AudioPlayMode.Background)
         ElseIf Tractor = True Then
             Tractor = False
-            lbl_Selected_Eqipment.Text = ""
+            lbl_Selected_Equipment.Text = ""
             My.Computer.Audio.Play(My.Resources.Turn_Off_Motor, AudioPlayMode.Background)
         End If
 
@@ -457,7 +457,7 @@ Partial Public Class Work_Order_Map
             Tape_Measure = False
             Backhoe = False
         End If
-        UpgradeButtonState()
+        UpdateButtonState()
     End Sub
 
     ''' <summary>

@@ -30,7 +30,7 @@ Partial Public Class Work_Order_Map
     ''' <summary>
     ''' Load runs once per form instance, so each new Work_Order_Map picks its layout from
     ''' WorkOrderNumber as it stands when the form is shown. The steps run in a fixed order: reset
-    ''' check, equipment label, tile painting with the order label, upgrade and countdown refresh,
+    ''' check, equipment label, tile painting with the order label, button and countdown refresh,
     ''' then the timer.
     ''' </summary>
     Private Sub Work_Order_Map_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -44,35 +44,35 @@ Partial Public Class Work_Order_Map
         End If
         ' This is cleared on every load, before any layout is painted, so the label starts empty
         ' whichever order is chosen.
-        lbl_Selected_Eqipment.Text = "" 'Clears Selected equipment name
+        lbl_Selected_Equipment.Text = "" 'Clears Selected equipment name
         ' For example, with WorkOrderNumber = 2 the second branch calls WorkOrder2 and shows "02".
         ' Only the values 1 through 6 match. Any other value, such as 0 or 7, paints no tiles and
-        ' leaves lbl_WorderOrder with its designer text, yet the two refreshes and the timer start
+        ' leaves lbl_WorkOrder with its designer text, yet the two refreshes and the timer start
         ' below still run.
         If Global_Storage.WorkOrderNumber = 1 Then 'Checks var to see witch workorder to load
             WorkOrder1()
             ' Each branch sets a fixed two-digit string rather than formatting the number, so a
             ' new order needs both its own branch and its own label text.
-            lbl_WorderOrder.Text = "01"
+            lbl_WorkOrder.Text = "01"
         ElseIf Global_Storage.WorkOrderNumber = 2 Then
             WorkOrder2()
-            lbl_WorderOrder.Text = "02"
+            lbl_WorkOrder.Text = "02"
         ElseIf Global_Storage.WorkOrderNumber = 3 Then
             WorkOrder3()
-            lbl_WorderOrder.Text = "03"
+            lbl_WorkOrder.Text = "03"
         ElseIf Global_Storage.WorkOrderNumber = 4 Then
             WorkOrder4()
-            lbl_WorderOrder.Text = "04"
+            lbl_WorkOrder.Text = "04"
         ElseIf Global_Storage.WorkOrderNumber = 5 Then
             WorkOrder5()
-            lbl_WorderOrder.Text = "05"
+            lbl_WorkOrder.Text = "05"
         ElseIf Global_Storage.WorkOrderNumber = 6 Then
             WorkOrder6()
-            lbl_WorderOrder.Text = "06"
+            lbl_WorkOrder.Text = "06"
         End If
         ' Both refreshes run after the tiles and the order label are set, whichever branch was
         ' taken, and before the timer starts.
-        UpgradeButtonState()
+        UpdateButtonState()
         CountdownUpdate()
         ' The timer starts only after the map, the order label and the countdown are in place.
         WorkDayTimer.Start()

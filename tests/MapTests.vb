@@ -27,12 +27,12 @@ Public Class MapTests
                          Dim button = Tool(map, Tools(i))
                          Dim picture = button.BackgroundImage
                          Click(button)
-                         Assert.Equal(names(i), map.lbl_Selected_Eqipment.Text)
+                         Assert.Equal(names(i), map.lbl_Selected_Equipment.Text)
                          Assert.NotSame(picture, button.BackgroundImage)
                      Next
                  Next
                  Click(Tool(map, "Tractor"))
-                 Assert.Equal("", map.lbl_Selected_Eqipment.Text)
+                 Assert.Equal("", map.lbl_Selected_Equipment.Text)
              End Sub)
     End Sub
 
@@ -111,7 +111,7 @@ Public Class MapTests
                  Dim codeScreen As New Work_Order_Code_Form(storage)
                  Click(codeScreen.btn_Next)
                  Assert.True(codeScreen.IsDisposed)
-                 Assert.Equal("02", Showing(Of Work_Order_Map)().lbl_WorderOrder.Text)
+                 Assert.Equal("02", Showing(Of Work_Order_Map)().lbl_WorkOrder.Text)
                  codeScreen = New Work_Order_Code_Form(storage)
                  BackToMenu(codeScreen)
              End Sub)

@@ -14,7 +14,7 @@ Public Class MenuTests
                  Dim map = Showing(Of Work_Order_Map)()
                  Assert.NotNull(map)
                  Assert.True(menu.IsDisposed)
-                 Assert.Equal("01", map.lbl_WorderOrder.Text)
+                 Assert.Equal("01", map.lbl_WorkOrder.Text)
                  Tick(map.WorkDayTimer)
                  Assert.Equal("300", map.lbl_Timer.Text)
              End Sub)
@@ -60,7 +60,7 @@ Public Class MenuTests
                  screen.tb_Password.Text = code
                  Click(screen.btn_Submit)
                  Assert.True(screen.IsDisposed)
-                 Assert.Equal(order, Showing(Of Work_Order_Map)().lbl_WorderOrder.Text)
+                 Assert.Equal(order, Showing(Of Work_Order_Map)().lbl_WorkOrder.Text)
              End Sub)
     End Sub
 
